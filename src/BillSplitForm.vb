@@ -91,7 +91,7 @@ Public Class BillSplitForm
 
         ' variables from the Add Name Button
 
-        Dim NameTextBox As String = ""
+        Dim NewName As String = ""
         Dim counter As Integer = 0
         Dim DuplicateName As Boolean = False
 
@@ -107,7 +107,7 @@ Public Class BillSplitForm
 
             ' With the Simple drop-down style, the user types the new name straight into the combo
             ' box.
-            NameTextBox = cboPersonName.Text
+            NewName = cboPersonName.Text
 
             ' Go to the combo box  and verify that the tex box (PersonName) on a  for loop
             'is not the same as the data entered into the name textbox.
@@ -115,7 +115,7 @@ Public Class BillSplitForm
             For counter = 0 To cboPersonName.Items.Count - 1 'names already on the list
 
                 ' The comparison ignores case, so "anne" counts as a duplicate of "Anne".
-                If NameTextBox.ToUpper = cboPersonName.Items(counter).ToString.ToUpper Then
+                If NewName.ToUpper = cboPersonName.Items(counter).ToString.ToUpper Then
                     DuplicateName = True
 
                 End If
@@ -132,7 +132,7 @@ Public Class BillSplitForm
             End If
             ' If the data in the Name Textbox IS NOT already on the list then add it to the list
 
-            cboPersonName.Items.Add(NameTextBox)
+            cboPersonName.Items.Add(NewName)
 
         End If
 
