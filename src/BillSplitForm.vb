@@ -72,17 +72,12 @@ Public Class BillSplitForm
 
     End Sub
     Private Sub btnDeleteName_Click(sender As Object, e As EventArgs) Handles btnDeleteName.Click
-        Dim DeleteItem As Integer = 0
-
-        ' Variables of Delete Name Button
-
         If cboPersonName.SelectedIndex = -1 Then
             MessageBox.Show("please select a name you would like to delete", "Input Error",
                              MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Else
-            DeleteItem = cboPersonName.SelectedIndex
-            cboPersonName.Items.RemoveAt(DeleteItem)
+            cboPersonName.Items.RemoveAt(cboPersonName.SelectedIndex)
 
         End If
 
